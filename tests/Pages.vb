@@ -1,5 +1,8 @@
 Imports System.Reflection
 
+' The pages share one display connection: tests that open them run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Module Pages
 
     ''' <summary>Raises a control's Click event the way a mouse click does.</summary>
