@@ -1,0 +1,67 @@
+Imports RechnenmitZundV_neu
+
+Public Class TaskTests
+
+    <Fact>
+    Public Sub AufgabeRevealsItsTaskWithItsAnswerBoxOrLoesungButton()
+        Using page1 As New Zahlen0()
+            page1.Show()
+            Pages.Click(page1.Aufgabe1)
+            Assert.Equal("(-3) + (+2) – (+5) – (-11) + (-6)                    Ergebnis:", page1.Text1.Text)
+            Assert.False(page1.Aufgabe1.Enabled)
+            Assert.True(page1.Eintrag1.Visible)
+            Assert.False(page1.Loesung1.Visible)
+            Pages.Click(page1.Aufgabe1a)
+            Assert.Equal("418 – (69 – 83) + (116 – 327)                     ", page1.Text1a.Text)
+            Assert.False(page1.Aufgabe1a.Enabled)
+            Assert.True(page1.Loesung1a.Visible)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("-1", "Richtig", "-1", True, False)>
+    <InlineData("", "Bitte eíne Eingabe machen!", "", False, False)>
+    <InlineData("5", "Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.", "-1", True, True)>
+    Public Sub EnterChecksTheAnswer(typed As String, message As String, textAfter As String, locked As Boolean, loesungShown As Boolean)
+        Using page1 As New Zahlen0()
+            page1.Show()
+            Pages.Click(page1.Aufgabe1)
+            page1.Eintrag1.Text = typed
+            Assert.Equal(message, Pages.MessageShownBy(Sub() Pages.PressEnter(page1.Eintrag1)))
+            Assert.Equal(textAfter, page1.Eintrag1.Text)
+            Assert.Equal(locked, page1.Eintrag1.ReadOnly)
+            Assert.Equal(loesungShown, page1.Loesung1.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoesungHandsItsPdfAddressToTheSystem()
+        ' Mono runs an executable that stands at the address's path under the working directory,
+        ' with that path as its $0.
+        Dim address = "https://www.rechenhilfe.example/Zahlen/Zahlen_Aufgabe1a.pdf"
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Dim recorder = IO.Path.Combine(folder, "https:/www.rechenhilfe.example/Zahlen/Zahlen_Aufgabe1a.pdf")
+        Dim record = IO.Path.Combine(folder, "opened")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(recorder))
+        IO.File.WriteAllText(recorder, "#!/bin/sh" & vbLf & "printf %s ""$0"" > '" & record & "'" & vbLf)
+        Process.Start("chmod", "+x """ & recorder & """").WaitForExit()
+        Dim before = Environment.CurrentDirectory
+        Using page1 As New Zahlen0()
+            Try
+                Environment.CurrentDirectory = folder
+                page1.Show()
+                Pages.Click(page1.Aufgabe1a)
+                page1.Loesung1a.PerformClick()
+                Dim deadline = DateTime.Now.AddSeconds(10)
+                While Not IO.File.Exists(record) AndAlso DateTime.Now < deadline
+                    Threading.Thread.Sleep(100)
+                End While
+                Assert.Equal(folder & "/" & address, IO.File.ReadAllText(record))
+            Finally
+                Environment.CurrentDirectory = before
+                IO.Directory.Delete(folder, True)
+            End Try
+        End Using
+    End Sub
+
+End Class
