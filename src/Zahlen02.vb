@@ -54,7 +54,7 @@ Public Class Zahlen02
     End Sub
 
     Private Sub Aufgabe11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe11.Click
-        Text2.Text = "(x + y - z)(x - y - z) = x²         xz - y² + x²"
+        Text2.Text = "(x + y - z)(x - y - z) = x²         xz - y² + z²"
         Me.Aufgabe11.Enabled = False
         Eintrag9.Visible = True
         Eintrag9.Focus()

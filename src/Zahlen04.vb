@@ -94,11 +94,11 @@ Public Class Zahlen04
 
     Private Sub Aufgabe24_Click(sender As Object, e As EventArgs) Handles Aufgabe24.Click
         ' The extra lines add the answer row. Eintrag15 is placed over the blank between "25a² -"
-        ' and "+ 4b²".
+        ' and "- 4b²".
         Text4.Text = "  (5a - 2b)²       (5a + 2b)²        (5a + 2b)(5a - 2b)   " & vbLf & _
                      "-------------- - ---------------- + ---------------------------- " & vbLf & _
                      "       12                  12                           12" & vbLf & _
-                     "    25a² -             + 4b²" & vbLf & _
+                     "    25a² -             - 4b²" & vbLf & _
                      "= ----------------------------" & vbLf & _
                      "                    12"
         Aufgabe24.Enabled = False
