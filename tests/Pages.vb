@@ -10,9 +10,9 @@ Module Pages
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Raises an answer box's KeyPress event for the Enter key.</summary>
-    Sub PressEnter(box As Control)
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {New KeyPressEventArgs(ChrW(13))})
+    ''' <summary>Raises an answer box's KeyPress event for a key.</summary>
+    Sub Press(box As Control, key As Char)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {New KeyPressEventArgs(key)})
     End Sub
 
     ''' <summary>

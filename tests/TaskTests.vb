@@ -19,15 +19,16 @@ Public Class TaskTests
     End Sub
 
     <Theory>
-    <InlineData("-1", "Richtig", "-1", True, False)>
-    <InlineData("", "Bitte eíne Eingabe machen!", "", False, False)>
-    <InlineData("5", "Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.", "-1", True, True)>
-    Public Sub EnterChecksTheAnswer(typed As String, message As String, textAfter As String, locked As Boolean, loesungShown As Boolean)
+    <InlineData("-1", vbCr, "Richtig", "-1", True, False)>
+    <InlineData("", vbCr, "Bitte eíne Eingabe machen!", "", False, False)>
+    <InlineData("5", vbCr, "Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.", "-1", True, True)>
+    <InlineData("5", "5", Nothing, "5", False, False)>
+    Public Sub OnlyEnterChecksTheAnswer(typed As String, key As Char, message As String, textAfter As String, locked As Boolean, loesungShown As Boolean)
         Using page1 As New Zahlen0()
             page1.Show()
             Pages.Click(page1.Aufgabe1)
             page1.Eintrag1.Text = typed
-            Assert.Equal(message, Pages.MessageShownBy(Sub() Pages.PressEnter(page1.Eintrag1)))
+            Assert.Equal(message, Pages.MessageShownBy(Sub() Pages.Press(page1.Eintrag1, key)))
             Assert.Equal(textAfter, page1.Eintrag1.Text)
             Assert.Equal(locked, page1.Eintrag1.ReadOnly)
             Assert.Equal(loesungShown, page1.Loesung1.Visible)
