@@ -41,10 +41,10 @@ Public Class TaskTests
         ' with that path as its $0.
         Dim address = "https://www.rechenhilfe.example/Zahlen/Zahlen_Aufgabe1a.pdf"
         Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-        Dim recorder = IO.Path.Combine(folder, "https:/www.rechenhilfe.example/Zahlen/Zahlen_Aufgabe1a.pdf")
+        Dim recorder = IO.Path.Combine(folder, address.Replace("//", "/"))
         Dim record = IO.Path.Combine(folder, "opened")
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(recorder))
-        IO.File.WriteAllText(recorder, "#!/bin/sh" & vbLf & "printf %s ""$0"" > '" & record & "'" & vbLf)
+        IO.File.WriteAllText(recorder, "#!/bin/sh" & vbLf & "printf %s ""$0"" > '" & record & ".new' && mv '" & record & ".new' '" & record & "'" & vbLf)
         Process.Start("chmod", "+x """ & recorder & """").WaitForExit()
         Dim before = Environment.CurrentDirectory
         Using page1 As New Zahlen0()
