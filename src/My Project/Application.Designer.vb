@@ -8,6 +8,13 @@ Namespace My
             Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterAllFormsClose
         End Sub
 
+        ' Under Mono, the bordered, auto-sized "Aufgabe" labels paint their text only in compatible text rendering.
+        Protected Shared ReadOnly Shadows Property UseCompatibleTextRendering() As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.RechnenmitZundV_neu.Zahlen0
         End Sub
