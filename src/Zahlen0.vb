@@ -112,10 +112,15 @@ cx As Int32, cy As Int32, uFlags As UInt32) As Boolean
 
         ' MainWindowHandle can still be zero until the new process has built its window and
         ' reached idle, and SetWindowPos would then have no window to act on.
-        p.WaitForInputIdle()
-        ' New IntPtr(-1) is HWND_TOPMOST, so calc stays above all non-topmost windows. NOMOVE and
-        ' NOSIZE make Windows ignore the zero position and size and change only the z-order.
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, (SWP_NOMOVE Or SWP_NOSIZE))
+        ' A launcher that has already exited, or has no window, cannot be waited on: the calculator
+        ' then stays where it opens.
+        Try
+            p.WaitForInputIdle()
+            ' New IntPtr(-1) is HWND_TOPMOST, so calc stays above all non-topmost windows. NOMOVE and
+            ' NOSIZE make Windows ignore the zero position and size and change only the z-order.
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, (SWP_NOMOVE Or SWP_NOSIZE))
+        Catch ex As InvalidOperationException
+        End Try
 
     End Sub
 
