@@ -573,8 +573,8 @@ Partial Class Zahlen01
         Me.Text2a.Name = "Text2a"
         Me.Text2a.Size = New System.Drawing.Size(489, 16)
         Me.Text2a.TabIndex = 1315
-        Me.Text2a.Text = "[(- 63 rs² t) : (+3 r² s³ t² )] * (- 2rs) - (+ 29 rs² t) : [(+ 7r³ s³ t) : (- 14" & _
-            "r² s t² )]   "
+        Me.Text2a.Text = "[(- 63 rs² t) : (+3 r² s³ t² )] * (- 2rs) - (+ 29 rs² t) : [(+ 7r³ s³ t³) : (- 14" & _
+            "r² s t )]   "
         '
         'Loesung2b
         '

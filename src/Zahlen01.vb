@@ -42,7 +42,7 @@ Public Class Zahlen01
     Private Sub Aufgabe6a_Click(sender As Object, e As EventArgs) Handles Aufgabe6a.Click
         ' The long run of spaces on the second line puts "t" under the dashes as a denominator.
         ' The box for the numerator sits above it.
-        Text2a.Text = "[(- 63 rs² t) : (+3 r² s³ t² )] * (- 2rs) - (+ 29 rs² t) : [(+ 7r³ s³ t) : (- 14r² s t² )] = --------" & vbLf & "                                                                                                                             t"
+        Text2a.Text = "[(- 63 rs² t) : (+3 r² s³ t² )] * (- 2rs) - (+ 29 rs² t) : [(+ 7r³ s³ t³) : (- 14r² s t )] = --------" & vbLf & "                                                                                                                             t"
         Aufgabe6a.Enabled = False
         Eintrag7.Visible = True
         Eintrag7.Focus()

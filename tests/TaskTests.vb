@@ -19,6 +19,18 @@ Public Class TaskTests
     End Sub
 
     <Theory>
+    <InlineData(GetType(Zahlen01), "Aufgabe6a", "Text2a", "[(+ 7r³ s³ t³) : (- 14r² s t )] = --------")>
+    <InlineData(GetType(Zahlen02), "Aufgabe11", "Text2", "= x²         xz - y² + z²")>
+    <InlineData(GetType(Zahlen04), "Aufgabe24", "Text4", "    25a² -             - 4b²")>
+    Public Sub RevealedTaskAgreesWithItsAnswer(page As Type, aufgabe As String, text As String, part As String)
+        Using form = DirectCast(Activator.CreateInstance(page), Form)
+            form.Show()
+            Pages.Click(form.Controls.Find(aufgabe, True)(0))
+            Assert.Contains(part, form.Controls.Find(text, True)(0).Text)
+        End Using
+    End Sub
+
+    <Theory>
     <InlineData("-1", vbCr, "Richtig", "-1", True, False)>
     <InlineData("", vbCr, "Bitte eíne Eingabe machen!", "", False, False)>
     <InlineData("5", vbCr, "Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.", "-1", True, True)>
