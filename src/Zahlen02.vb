@@ -134,7 +134,7 @@ Public Class Zahlen02
     End Sub
 
     Private Sub Aufgabe14a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe14a.Click
-        Text5a.Text = "(k + l + m + n)² = k² + l² + m² + n² + 2kl + 2km         lm + 2ln + 2mn"
+        Text5a.Text = "(k + l + m + n)² = k² + l² + m² + n² + 2kl + 2km         lm + 2kn + 2ln + 2mn"
         Me.Aufgabe14a.Enabled = False
         Eintrag36.Visible = True
         Eintrag36.Focus()

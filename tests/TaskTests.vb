@@ -21,6 +21,7 @@ Public Class TaskTests
     <Theory>
     <InlineData(GetType(Zahlen01), "Aufgabe6a", "Text2a", "[(+ 7r³ s³ t³) : (- 14r² s t )] = --------")>
     <InlineData(GetType(Zahlen02), "Aufgabe11", "Text2", "= x²         xz - y² + z²")>
+    <InlineData(GetType(Zahlen02), "Aufgabe14a", "Text5a", "+ 2km         lm + 2kn + 2ln + 2mn")>
     <InlineData(GetType(Zahlen04), "Aufgabe24", "Text4", "    25a² -             - 4b²")>
     Public Sub RevealedTaskAgreesWithItsAnswer(page As Type, aufgabe As String, text As String, part As String)
         Using form = DirectCast(Activator.CreateInstance(page), Form)
