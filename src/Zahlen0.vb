@@ -127,7 +127,7 @@ cx As Int32, cy As Int32, uFlags As UInt32) As Boolean
 
     Private Sub Eintrag1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag1.KeyPress
         ' Only Enter triggers the check. Other keys just edit the text.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' This is an exact string comparison with no number parsing: "-1" = (-3) + 2 - 5 + 11
             ' - 6. Input like " -1" or "-1,0" counts as wrong. MaxLength 2 in the designer must
             ' still fit the answer.
@@ -153,7 +153,7 @@ cx As Int32, cy As Int32, uFlags As UInt32) As Boolean
         End If
     End Sub
     Private Sub Eintrag3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag3.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' The comma is the decimal separator: 89,7 + 24,3 + (37,2 - 52,6) - 44,1 = 54,5.
             ' "54.5" is rejected. It just fits MaxLength 4.
             If Eintrag3.Text = "54,5" Then
@@ -174,7 +174,7 @@ cx As Int32, cy As Int32, uFlags As UInt32) As Boolean
     End Sub
 
     Private Sub Eintrag5_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag5.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' 4 + 4 - 4 + 4 - 4 - 4 - 4 + 4 = 0. MaxLength 1 allows only a single character.
             If Eintrag5.Text = "0" Then
                 MsgBox("Richtig")
@@ -194,7 +194,7 @@ cx As Int32, cy As Int32, uFlags As UInt32) As Boolean
     End Sub
 
     Private Sub Eintrag7_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag7.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' -6xy - 20xy - 6xy + 36xy = 4xy. The match is case-sensitive and order-sensitive, so
             ' "4yx" and "4XY" fail. MaxLength is 3.
             If Eintrag7.Text = "4xy" Then

@@ -189,12 +189,12 @@ Public Class Zahlen02
     End Sub
 
     ''' <summary>
-    ''' Each KeyPress handler acts only on Enter (ChrW(13)). Empty input only prompts and leaves the
-    ''' box editable. A right answer locks the box. A wrong one replaces the text with the answer,
-    ''' locks it and reveals the solution button, which a right answer never shows.
+    ''' Each KeyPress handler acts only on Enter (ControlChars.Cr). Empty input only prompts and
+    ''' leaves the box editable. A right answer locks the box. A wrong one replaces the text with the
+    ''' answer, locks it and reveals the solution button, which a right answer never shows.
     ''' </summary>
     Private Sub Eintrag5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag5.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' Worked: 9w · 9w = 81w², which is subtracted in the difference of squares, so the
             ' answer is -81. Since the match is exact, "81" without the sign counts as wrong.
             If Eintrag5.Text = "-81" Then
@@ -213,7 +213,7 @@ Public Class Zahlen02
     End Sub
     
     Private Sub Eintrag9_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag9.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' Worked: the two xz products are -xz and -xz, giving -2.
             If Eintrag9.Text = "-2" Then
                 MsgBox("Richtig")
@@ -231,7 +231,7 @@ Public Class Zahlen02
         End If
     End Sub
     Private Sub Eintrag18_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag18.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' Worked: (4a - 2b)(5a - 3b) = 20a² - 22ab + 6b². Multiplied by (6a + 4b), the a²b
             ' terms give 80 - 132 = -52.
             If Eintrag18.Text = "-52" Then
@@ -251,7 +251,7 @@ Public Class Zahlen02
     End Sub
 
     Private Sub Eintrag23_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag23.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' Worked: (x + y)(x - 2y) - (x + 2y)(x - y) = -2xy. Then -2xy(x + y) gives -2x²y -
             ' 2xy², so the gap takes -2.
             If Eintrag23.Text = "-2" Then
@@ -270,7 +270,7 @@ Public Class Zahlen02
     End Sub
 
     Private Sub Eintrag26_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag26.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' Worked: (-1 + x)² and (1 - x)² both expand to x² - 2x + 1, so their difference is 0.
             If Eintrag26.Text = "0" Then
                 MsgBox("Richtig")
@@ -288,7 +288,7 @@ Public Class Zahlen02
     End Sub
 
     Private Sub Eintrag28_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag28.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' The comparison is an exact string match, so "44" without the plus sign counts as
             ' wrong. Worked: 24kl + 20kl = 44kl, while 9k² - 25k² + 16k² = 0 and 16l² - 4l² - 9l²
             ' - 2l² = l². MaxLength 3 on this box just fits "+44".
@@ -308,7 +308,7 @@ Public Class Zahlen02
     End Sub
 
     Private Sub Eintrag36_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag36.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' Every cross term of a squared sum is doubled, so the coefficient is +2, and the sign
             ' must be typed.
             If Eintrag36.Text = "+2" Then
@@ -328,7 +328,7 @@ Public Class Zahlen02
     End Sub
 
     Private Sub Eintrag40_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag40.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' 9a² + 64 = (3a)² + 8², so the middle term is 2 · 3a · 8 = 48a. The entry must read
             ' exactly "+48a", which MaxLength 4 just fits.
             If Eintrag40.Text = "+48a" Then

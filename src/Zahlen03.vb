@@ -183,14 +183,14 @@ Public Class Zahlen03
 #End Region
 #Region "Auswerteprozeduren für Aufgabe 1"
     ''' <summary>
-    ''' Chr(13) is Enter, so other keys pass through to the box untouched. The check is an exact
-    ''' string compare: "3x" from (21x - 14y) : 7 = 3x - 2y. "3X" and " 3x" are wrong. MaxLength 2
-    ''' matches the answer's length, so a longer answer also needs a larger MaxLength in the
-    ''' designer.
+    ''' ControlChars.Cr is Enter, so other keys pass through to the box untouched. The check is an
+    ''' exact string compare: "3x" from (21x - 14y) : 7 = 3x - 2y. "3X" and " 3x" are wrong.
+    ''' MaxLength 2 matches the answer's length, so a longer answer also needs a larger MaxLength in
+    ''' the designer.
     ''' </summary>
     Private Sub Eintrag1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag1.KeyPress
         'Auswerteprozeduren für Aufgabe 1
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If Eintrag1.Text = "3x" Then
                 MsgBox("Richtig")
                 Eintrag1.ReadOnly = True
@@ -212,7 +212,7 @@ Public Class Zahlen03
 #Region "Auswerteprozeduren für Aufgabe 2"
     Private Sub Eintrag8_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag8.KeyPress
         'Auswerteprozeduren für Aufgabe 2
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' The comma is the decimal sign, so "4.4" counts as wrong. Worked: 11,44lmn² : 2,6ln =
             ' 4,4mn, and MaxLength 3 fits "4,4".
             If Eintrag8.Text = "4,4" Then
@@ -233,7 +233,7 @@ Public Class Zahlen03
 #Region "Auswerteprozeduren für Aufgabe 3"
     Private Sub Eintrag10_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag10.KeyPress
         'Auswerteprozeduren für Aufgabe 3
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' 38u² - 57uv = 19u(2u - 3v), so the quotient is 19u.
             If Eintrag10.Text = "19u" Then
                 MsgBox("Richtig")
@@ -254,7 +254,7 @@ Public Class Zahlen03
 #Region "Auswerteprozeduren für Aufgabe 4"
     Private Sub Eintrag12_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag12.KeyPress
         'Auswerteprozeduren für Aufgabe 4
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' The box sits before x², so only the coefficient is asked. Check: (3x + 1)(4x² - 7x +
             ' 3) = 12x³ - 17x² + 2x + 3.
             If Eintrag12.Text = "4" Then
@@ -276,7 +276,7 @@ Public Class Zahlen03
 #Region "Auswerteprozeduren für Aufgabe 5"
     Private Sub Eintrag20_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag20.KeyPress
         'Auswerteprozeduren für Aufgabe 5
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' The missing term is a sign: x³ + y³ = (x + y)(x² - xy + y²).
             If Eintrag20.Text = "+" Then
                 MsgBox("Richtig")
@@ -296,7 +296,7 @@ Public Class Zahlen03
 #Region "Auswerteprozeduren für Aufgabe 6"
     Private Sub Eintrag25_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag25.KeyPress
         'Auswerteprozeduren für Aufgabe 6
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' The answer must be typed without spaces. MaxLength 3 leaves no room for "x - 3".
             ' Worked: x² - 3x = x(x - 3).
             If Eintrag25.Text = "x-3" Then
@@ -317,7 +317,7 @@ Public Class Zahlen03
 #Region "Auswerteprozeduren für Aufgabe 8"
     Private Sub Eintrag29_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag29.KeyPress
         'Auswerteprozeduren für Aufgabe 8
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' 9a² + 6ab + b² = (3a + b)², so 4x² - (3a + b)² splits into (2x + (3a + b))(2x - (3a
             ' + b)). MaxLength 4 again rules out spaces.
             If Eintrag29.Text = "3a+b" Then
@@ -338,7 +338,7 @@ Public Class Zahlen03
 #Region "Auswerteprozeduren für Aufgabe 9"
     Private Sub Eintrag33_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag33.KeyPress
         'Auswerteprozeduren für Aufgabe 9
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' 4b² - 9 = (2b - 3)(2b + 3), a difference of squares.
             If Eintrag33.Text = "2b+3" Then
                 MsgBox("Richtig")
@@ -358,7 +358,7 @@ Public Class Zahlen03
 #Region "Auswerteprozeduren für Aufgabe 10"
     Private Sub Eintrag37_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag37.KeyPress
         'Auswerteprozeduren für Aufgabe 10
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' The box holds the factor placed before the squared bracket: 4b - 12b² + 9b³ = b(9b²
             ' - 12b + 4) = b(2 - 3b)².
             If Eintrag37.Text = "b" Then

@@ -170,7 +170,7 @@ Public Class Zahlen04
         ' case-sensitive, so "B" or " b" counts as wrong. MaxLength 1 in the designer leaves room
         ' only for the single letter. Worked check: (a²b - ab²)/(a²c - ac²) = ab(a - b)/(ac(a -
         ' c)) = b(a - b)/(c(a - c)), so the gap before (a-b) takes "b".
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If Eintrag3.Text = "b" Then
                 MsgBox("Richtig")
                 Eintrag3.ReadOnly = True
@@ -193,7 +193,7 @@ Public Class Zahlen04
         End If
     End Sub
     Private Sub Eintrag9_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag9.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' The match has no spaces because MaxLength 4 would cut "3a + 1". Worked check: 9a² +
             ' 6a + 1 = (3a + 1)², divided by (1 + 3a) leaves 3a + 1.
             If Eintrag9.Text = "3a+1" Then
@@ -213,7 +213,7 @@ Public Class Zahlen04
         End If
     End Sub
     Private Sub Eintrag11_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag11.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' Worked check: ((a + b)² - (a - b)²)/4 = (4ab)/4 = ab.
             If Eintrag11.Text = "ab" Then
                 MsgBox("Richtig")
@@ -232,7 +232,7 @@ Public Class Zahlen04
         End If
     End Sub
     Private Sub Eintrag15_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag15.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' "40ab" uses all four characters MaxLength allows, so the expected answer cannot be
             ' longer without changing the designer.
             If Eintrag15.Text = "40ab" Then
@@ -254,7 +254,7 @@ Public Class Zahlen04
     End Sub
 
     Private Sub Eintrag21_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag21.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' Worked check: 1 + 1/(x + y) = (x + y + 1)/(x + y), so the gap after "x +" takes "y".
             If Eintrag21.Text = "y" Then
                 MsgBox("Richtig")
@@ -274,7 +274,7 @@ Public Class Zahlen04
     End Sub
 
     Private Sub Eintrag24_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag24.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' Worked check: 1/(a - 3) + a - 3 = (1 + a² - 6a + 9)/(a - 3) = (a² - 6a + 10)/(a -
             ' 3), so the gap after "a² -" takes "6a" (MaxLength 2).
             If Eintrag24.Text = "6a" Then
